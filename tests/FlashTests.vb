@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test a job, through the program's own classes as Flash.exe joins them.
+''' Starting the program and showing its help window, through its own classes as Flash.exe joins them.
 ''' </summary>
 Public Class FlashTests
 
